@@ -617,6 +617,8 @@ Partial Public Class frmMain
         panEmpireOverview.Show()
         panResearches.Hide()
         btnClearEmpireInfo.Show()
+        'show the worth of the saved levels
+        Call LoadPlanetInfo(9)
     End Sub
 
     Private Sub LoadResearchesFromFile()

@@ -68,5 +68,48 @@ Partial Public Class frmMain
     ''' Planets.
     ''' </summary>
     Private rdbChoosePlanet(8) As RadioButton
+
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'fill the control arrays and the planets before anything is clicked
+        Dim x As Integer
+        Call LoadPlanetButtons()
+        Call LoadPlanetsTextboxes()
+        Call LoadResearchesTextboxes()
+        Call LoadTotalShipsLabels()
+        rdbChoosePlanet(0) = rdbPlanet0
+        rdbChoosePlanet(1) = rdbPlanet1
+        rdbChoosePlanet(2) = rdbPlanet2
+        rdbChoosePlanet(3) = rdbPlanet3
+        rdbChoosePlanet(4) = rdbPlanet4
+        rdbChoosePlanet(5) = rdbPlanet5
+        rdbChoosePlanet(6) = rdbPlanet6
+        rdbChoosePlanet(7) = rdbPlanet7
+        rdbChoosePlanet(8) = rdbPlanet8
+        For x = 0 To 8
+            ReDim Planets(x).Fleet(11)
+            ReDim Planets(x).Production(3)
+            ReDim Planets(x).Buildings(17)
+            ReDim Planets(x).Defenses(9)
+            Call ShowPlanetName(x)
+        Next x
+    End Sub
+
+    ''' <summary>
+    ''' Returns the whole text of the file that FileNumber stands for, as it is on disk. A file
+    ''' that does not exist yet reads as "".
+    ''' </summary>
+    Private Function ReadFromFile(ByVal FileNumber As Integer) As String
+        Dim FileName As String = ""
+        Select Case FileNumber
+            Case 10
+                FileName = CurDir() & "\empire.OOG"
+            Case 11
+                FileName = CurDir() & "\planetname.OOG"
+        End Select
+        If Dir(FileName) = "" Then Return ""
+        FileOpen(FileNumber, FileName, OpenMode.Input)
+        ReadFromFile = InputString(FileNumber, CInt(LOF(FileNumber)))
+        FileClose(FileNumber)
+    End Function
 #End Region
 End Class
