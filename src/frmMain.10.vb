@@ -123,6 +123,7 @@ Partial Public Class frmMain
         Me.chkAutoSave.Name = "chkAutoSave"
         Me.chkAutoSave.Size = New System.Drawing.Size(584, 72)
         Me.chkAutoSave.TabIndex = 121
+        Me.chkAutoSave.Text = "Auto save: write the text on the Notes tab back to its file before another file is shown"
         '
         'Label4
         '

@@ -68,6 +68,11 @@ Partial Public Class frmMain
     ''' Planets.
     ''' </summary>
     Private rdbChoosePlanet(8) As RadioButton
+    ''' <summary>
+    ''' The files by their numbers: 1 to 7 in the order of the Notes tab's radio buttons, 9
+    ''' settings, 10 empire and 11 planet names. 8 stands for none.
+    ''' </summary>
+    Private FileNames() As String = {"", "raidreports.OOG", "raidoverview.OOG", "attacked.OOG", "espionage.OOG", "planetinfo.OOG", "messages.OOG", "statistics.OOG", "", "settings.OOG", "empire.OOG", "planetname.OOG"}
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'fill the control arrays and the planets before anything is clicked
@@ -92,6 +97,8 @@ Partial Public Class frmMain
             ReDim Planets(x).Defenses(9)
             Call ShowPlanetName(x)
         Next x
+        'auto save as it was left, off without settings.OOG
+        chkAutoSave.Checked = InStr(ReadFromFile(9), "$$$AUTOSAVE$True$$$") > 0
     End Sub
 
     ''' <summary>
@@ -99,17 +106,18 @@ Partial Public Class frmMain
     ''' that does not exist yet reads as "".
     ''' </summary>
     Private Function ReadFromFile(ByVal FileNumber As Integer) As String
-        Dim FileName As String = ""
-        Select Case FileNumber
-            Case 10
-                FileName = CurDir() & "\empire.OOG"
-            Case 11
-                FileName = CurDir() & "\planetname.OOG"
-        End Select
+        Dim FileName As String = CurDir() & "\" & FileNames(FileNumber)
         If Dir(FileName) = "" Then Return ""
         FileOpen(FileNumber, FileName, OpenMode.Input)
         ReadFromFile = InputString(FileNumber, CInt(LOF(FileNumber)))
         FileClose(FileNumber)
     End Function
+
+    Private Sub WriteToFile(ByVal FileNumber As Integer, ByVal Text As String)
+        'replaces the whole text of the file that FileNumber stands for
+        FileOpen(FileNumber, CurDir() & "\" & FileNames(FileNumber), OpenMode.Output)
+        Print(FileNumber, Text)
+        FileClose(FileNumber)
+    End Sub
 #End Region
 End Class
