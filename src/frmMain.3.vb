@@ -71,4 +71,56 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
+#Region "Raids"
+    Private Function ReportNumber(ByVal Report As String, ByVal After As String, ByVal Before As String) As Long
+        'the number between After and the next Before, "." being the thousands separator; 0 when it is not there
+        Dim Start As Integer = InStr(Report, After)
+        If Start = 0 Then Return 0
+        Start = Start + Len(After)
+        If InStr(Start, Report, Before) = 0 Then Return 0
+        Return CLng(Val(Replace(Mid(Report, Start, InStr(Start, Report, Before) - Start), ".", "")))
+    End Function
+
+    Private Sub btnSummarizeRaidReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSummarizeRaidReport.Click
+        Dim Report As String = txtInput.Text
+        Dim Start As Integer = InStr(Report, "met in battle on (")
+        If Start = 0 Then
+            MsgBox("There is no battle report in the text (""met in battle"" is missing).", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Summarize raid report")
+            Exit Sub
+        End If
+        Dim Summary As String
+        Dim Metall, Crystal, Deuterium As Long
+        'date and time, then the defender with his coordinates
+        Start = Start + Len("met in battle on (")
+        Summary = Mid(Report, Start, InStr(Start, Report, ")") - Start)
+        Start = InStr(Report, "Defender ") + Len("Defender ")
+        Summary = Summary & " " & Mid(Report, Start, InStr(Start, Report, ")") + 1 - Start)
+        'nothing is captured when the attacker lost or it was a draw
+        Metall = ReportNumber(Report, "captured ", " metal")
+        Crystal = ReportNumber(Report, " metal, ", " crystal")
+        Deuterium = ReportNumber(Report, " crystal and ", " deuterium")
+        Summary = Summary & " - captured " & Metall & " metal, " & Crystal & " crystal, " & Deuterium & " deuterium = " & (Metall + Crystal + Deuterium)
+        Summary = Summary & " - units lost: attacker " & ReportNumber(Report, "attacker lost a total of ", " units") & ", defender " & ReportNumber(Report, "defender lost a total of ", " units")
+        Summary = Summary & " - debris field " & ReportNumber(Report, "now float ", " metal") & " metal, " & ReportNumber(Report, " metal and ", " crystal") & " crystal"
+        If chkFleetCrushing.Checked Then Summary = Summary & " - fleet crushing"
+        If chkFirstRaidOfDay.Checked Then Summary = Summary & " - first raid of day"
+        txtOutput.Text = Summary
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        txtInput.Clear()
+        txtOutput.Clear()
+    End Sub
+
+    Private Sub btnAddToFiles_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddToFiles.Click
+        If txtOutput.Text = "" Then
+            MsgBox("Summarize the raid report first.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Add to files")
+            Exit Sub
+        End If
+        'newest first, each followed by a blank line
+        Call WriteToFile(1, txtInput.Text & vbCrLf & vbCrLf & ReadFromFile(1))
+        Call WriteToFile(2, txtOutput.Text & vbCrLf & vbCrLf & ReadFromFile(2))
+    End Sub
+#End Region
+
 End Class
