@@ -123,4 +123,43 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
+#Region "Settings"
+    Private Sub btnApplyNewPlanetName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApplyNewPlanetName.Click
+        Dim x As Integer
+        Dim Planet As Integer = -1
+        For x = 0 To 8
+            If rdbChoosePlanet(x).Checked Then Planet = x
+        Next x
+        If Planet = -1 Or txtNewPlanetName.Text = "" Then
+            MsgBox("Choose a planet and write its new name.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Change planet name")
+            Exit Sub
+        End If
+        'in front of the older names, so ShowPlanetName finds the newest first
+        Call WriteToFile(11, "$$$PLANET$" & Planet & "$$$PLANETNAME$" & txtNewPlanetName.Text & "$" & vbCrLf & ReadFromFile(11))
+        Call ShowPlanetName(Planet)
+    End Sub
+#End Region
+
+#Region "Help"
+    Private Sub mnuHelpInstructions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpInstructions.Click
+        Dim strHelp As String
+        strHelp = "Raids: paste a battle report, click ""Summarize raid report"" and then " & _
+        """Add to files"" to keep the report and its summary." & vbCrLf & _
+        "Empire: choose a planet, fill in its fleet, production, buildings and " & _
+        "defenses and click ""Save"", with todays date if you want to find it again " & _
+        "by that date. ""Overview"" shows the totals and the worth of the empire, " & _
+        """Add researches"" takes your research levels." & vbCrLf & _
+        "Notes: choose a file to view, edit, search and save it. The View and Edit " & _
+        "menus open their files there." & vbCrLf & _
+        "Settings: give a planet a new name, and choose whether the notes are saved " & _
+        "automatically."
+        MsgBox(strHelp, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Instructions")
+    End Sub
+
+    Private Sub mnuHelpAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpAbout.Click
+        'name and version as the title gives them
+        MsgBox(Me.Text, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "About")
+    End Sub
+#End Region
+
 End Class
