@@ -13,12 +13,12 @@ Partial Public Class frmMain
         If AutoSave And intFileNumber <> 0 Then Call WriteToFile(intFileNumber, txtEditFile.Text)
     End Sub
 
-    Private Sub rdbFile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbRaidReports.CheckedChanged, rdbRaidOverview.CheckedChanged, rdbAttacked.CheckedChanged, rdbEspionage.CheckedChanged, rdbPlanetInfo.CheckedChanged, rdbMessages.CheckedChanged, rdbStatistics.CheckedChanged
-        If sender.Checked Then
+    Private Sub rdbFile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbRaidReports.CheckedChanged, rdbRaidOverview.CheckedChanged, rdbAttacked.CheckedChanged, rdbEspionage.CheckedChanged, rdbPlanetInfo.CheckedChanged, rdbMessages.CheckedChanged, rdbStatistics.CheckedChanged, rdbOtherFIle.CheckedChanged
+        If Not sender.Checked Then
+            Call AutoSaveFile()
+        ElseIf sender IsNot rdbOtherFIle Then
             'the radio buttons' order gives the files' numbers 1 to 7
             Call ShowFile(Array.IndexOf(New RadioButton() {Nothing, rdbRaidReports, rdbRaidOverview, rdbAttacked, rdbEspionage, rdbPlanetInfo, rdbMessages, rdbStatistics}, sender))
-        Else
-            Call AutoSaveFile()
         End If
     End Sub
 

@@ -121,6 +121,10 @@ Public Class NotesTests
         Form.txtEditFile.Text = "attack notes"
         Form.mnuEdit.PerformSelect()
         Assert.Equal("attack notes", ReadFile("attacked.OOG"))
+        Form.mnuEditEmpire.PerformClick()
+        Form.txtEditFile.Text &= "hand note"
+        Form.rdbStatistics.PerformClick()
+        Assert.EndsWith("hand note", ReadFile("empire.OOG"))
         Form.Dispose()
 
         Start()
