@@ -618,6 +618,7 @@ Partial Public Class frmMain
         panResearches.Hide()
         btnClearEmpireInfo.Show()
         'show the worth of the saved levels
+        intPlanet = 9
         Call LoadPlanetInfo(9)
     End Sub
 

@@ -325,8 +325,8 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' This field is separate from chkAutoSave and starts as False. It changes only when code
-    ''' assigns it, so ticking the box does not update it by itself.
+    ''' Starts as False; chkAutoSave's CheckedChanged sets it, and Load ticks the box as
+    ''' settings.OOG keeps it.
     ''' </summary>
     Dim AutoSave As Boolean
 
