@@ -72,29 +72,31 @@ Partial Public Class frmMain
 #End Region
 
 #Region "Raids"
-    Private Function ReportNumber(ByVal Report As String, ByVal After As String, ByVal Before As String) As Long
-        'the number between After and the next Before, "." being the thousands separator; 0 when it is not there
+    Private Function ReportText(ByVal Report As String, ByVal After As String, ByVal Before As String) As String
+        'the text between After and the next Before; "" when it is not there
         Dim Start As Integer = InStr(Report, After)
-        If Start = 0 Then Return 0
+        If Start = 0 Then Return ""
         Start = Start + Len(After)
-        If InStr(Start, Report, Before) = 0 Then Return 0
-        Return CLng(Val(Replace(Mid(Report, Start, InStr(Start, Report, Before) - Start), ".", "")))
+        Dim Finish As Integer = InStr(Start, Report, Before)
+        If Finish = 0 Then Return ""
+        Return Mid(Report, Start, Finish - Start)
+    End Function
+
+    Private Function ReportNumber(ByVal Report As String, ByVal After As String, ByVal Before As String) As Long
+        'a number of the report, "." being the thousands separator; 0 when it is not there
+        Return CLng(Val(Replace(ReportText(Report, After, Before), ".", "")))
     End Function
 
     Private Sub btnSummarizeRaidReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSummarizeRaidReport.Click
         Dim Report As String = txtInput.Text
-        Dim Start As Integer = InStr(Report, "met in battle on (")
-        If Start = 0 Then
+        If InStr(Report, "met in battle on (") = 0 Then
             MsgBox("There is no battle report in the text (""met in battle"" is missing).", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Summarize raid report")
             Exit Sub
         End If
         Dim Summary As String
         Dim Metall, Crystal, Deuterium As Long
         'date and time, then the defender with his coordinates
-        Start = Start + Len("met in battle on (")
-        Summary = Mid(Report, Start, InStr(Start, Report, ")") - Start)
-        Start = InStr(Report, "Defender ") + Len("Defender ")
-        Summary = Summary & " " & Mid(Report, Start, InStr(Start, Report, ")") + 1 - Start)
+        Summary = ReportText(Report, "met in battle on (", ")") & " " & ReportText(Report, "Defender ", ")") & ")"
         'nothing is captured when the attacker lost or it was a draw
         Metall = ReportNumber(Report, "captured ", " metal")
         Crystal = ReportNumber(Report, " metal, ", " crystal")
