@@ -6,11 +6,15 @@ Partial Public Class frmMain
         'the file that Save and Undo act on
         intFileNumber = FileNumber
         txtEditFile.Text = ReadFromFile(FileNumber)
+        txtEditFile.Modified = False
     End Sub
 
     Private Sub AutoSaveFile()
-        'writes the editor back to its file before another file replaces it
-        If AutoSave And intFileNumber <> 0 Then Call WriteToFile(intFileNumber, txtEditFile.Text)
+        'writes the user's changes back to their file before another file replaces them
+        If AutoSave And intFileNumber <> 0 And txtEditFile.Modified Then
+            Call WriteToFile(intFileNumber, txtEditFile.Text)
+            txtEditFile.Modified = False
+        End If
     End Sub
 
     Private Sub rdbFile_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbRaidReports.CheckedChanged, rdbRaidOverview.CheckedChanged, rdbAttacked.CheckedChanged, rdbEspionage.CheckedChanged, rdbPlanetInfo.CheckedChanged, rdbMessages.CheckedChanged, rdbStatistics.CheckedChanged, rdbOtherFIle.CheckedChanged
@@ -24,6 +28,7 @@ Partial Public Class frmMain
 
     Private Sub btnEditFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditFile.Click
         If intFileNumber <> 0 Then Call WriteToFile(intFileNumber, txtEditFile.Text)
+        txtEditFile.Modified = False
     End Sub
 
     Private Sub btnUndoEditFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUndoEditFile.Click
@@ -49,6 +54,8 @@ Partial Public Class frmMain
         Dim Views() As Object = {mnuViewRaidReports, mnuViewRaidOverview, mnuViewAttacked, mnuViewEspionage, mnuViewPlanetInfo, mnuViewMessages, mnuViewStatistics, btnViewLongReports, btnViewShortReports}
         Dim Files() As RadioButton = {rdbRaidReports, rdbRaidOverview, rdbAttacked, rdbEspionage, rdbPlanetInfo, rdbMessages, rdbStatistics, rdbRaidReports, rdbRaidOverview}
         TabControlMain.SelectedTab = TabNotes
+        'a file already chosen is left and chosen again, so that it is shown as it is now
+        Files(Array.IndexOf(Views, sender)).Checked = False
         Files(Array.IndexOf(Views, sender)).Checked = True
     End Sub
 

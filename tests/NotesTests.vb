@@ -116,13 +116,16 @@ Public Class NotesTests
         Form.chkAutoSave.Checked = True
         Assert.Contains("$$$AUTOSAVE$True$$$", ReadFile("settings.OOG"))
         Form.txtEditFile.Text = "planet notes"
+        Form.txtEditFile.Modified = True
         Form.rdbAttacked.PerformClick()
         Assert.Equal("planet notes", ReadFile("planetinfo.OOG"))
         Form.txtEditFile.Text = "attack notes"
+        Form.txtEditFile.Modified = True
         Form.mnuEdit.PerformSelect()
         Assert.Equal("attack notes", ReadFile("attacked.OOG"))
         Form.mnuEditEmpire.PerformClick()
         Form.txtEditFile.Text &= "hand note"
+        Form.txtEditFile.Modified = True
         Form.rdbStatistics.PerformClick()
         Assert.EndsWith("hand note", ReadFile("empire.OOG"))
         Form.Dispose()
@@ -133,5 +136,22 @@ Public Class NotesTests
         Form.Dispose()
         Start()
         Assert.False(Form.chkAutoSave.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub AutoSave_ViewShowsTheFileAsItIsNow_AndLeavesWhatOthersWroteUnlessTheUserChangedIt()
+        WriteFile("settings.OOG", "$$$AUTOSAVE$True$$$")
+        Start()
+        Form.btnViewShortReports.PerformClick()
+        Form.TabControlMain.SelectedTab = Form.TabRaids
+        Form.txtOutput.Text = "new summary"
+        Form.btnAddToFiles.PerformClick()
+        Form.btnViewShortReports.PerformClick()
+        Assert.Equal("new summary" & vbCrLf & vbCrLf, Form.txtEditFile.Text)
+        Form.TabControlMain.SelectedTab = Form.TabRaids
+        Form.btnAddToFiles.PerformClick()
+        Form.mnuView.PerformSelect()
+        Form.mnuViewMessages.PerformClick()
+        Assert.Equal("new summary" & vbCrLf & vbCrLf & "new summary" & vbCrLf & vbCrLf, ReadFile("raidoverview.OOG"))
     End Sub
 End Class
