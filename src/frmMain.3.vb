@@ -53,10 +53,11 @@ Partial Public Class frmMain
         'show the notes tab with the file of the menu item or button chosen
         Dim Views() As Object = {mnuViewRaidReports, mnuViewRaidOverview, mnuViewAttacked, mnuViewEspionage, mnuViewPlanetInfo, mnuViewMessages, mnuViewStatistics, btnViewLongReports, btnViewShortReports}
         Dim Files() As RadioButton = {rdbRaidReports, rdbRaidOverview, rdbAttacked, rdbEspionage, rdbPlanetInfo, rdbMessages, rdbStatistics, rdbRaidReports, rdbRaidOverview}
+        Dim File As RadioButton = Files(Array.IndexOf(Views, sender))
         TabControlMain.SelectedTab = TabNotes
         'a file already chosen is left and chosen again, so that it is shown as it is now
-        Files(Array.IndexOf(Views, sender)).Checked = False
-        Files(Array.IndexOf(Views, sender)).Checked = True
+        File.Checked = False
+        File.Checked = True
     End Sub
 
     Private Sub mnuEditFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditSettings.Click, mnuEditEmpire.Click
