@@ -387,8 +387,7 @@ Partial Public Class frmMain
             If txtPlanets(x).Text = "" Then txtPlanets(x).Text = "0"
         Next x
         For x = 0 To 43
-            ' A box that CInt cannot convert is skipped, so that slot keeps its previous value and
-            ' that value is what gets saved.
+            ' A box that CInt cannot convert stops the save, so no earlier value is saved in its place.
             Try
                 Select Case x
                     Case 0 To 11
@@ -407,6 +406,8 @@ Partial Public Class frmMain
                         Planets(intPlanet).Defenses(x - 34) = CInt(txtPlanets(x).Text)
                 End Select
             Catch
+                MsgBox("""" & txtPlanets(x).Text & """ is not a number. The planet was not saved.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Save planet")
+                Exit Sub
             End Try
         Next
 

@@ -70,12 +70,14 @@ Partial Public Class frmMain
 
             Try
                 'add the size of the upcoming production period into the total production values
-                txtTotalMetall.Text = CStr(CInt(txtTotalMetall.Text) * CInt(txtProductionPeriodTotal.Text) \ dividor)
-                txtTotalCrystal.Text = CStr(CInt(txtTotalCrystal.Text) * CInt(txtProductionPeriodTotal.Text) \ dividor)
-                txtTotalDeuterium.Text = CStr(CInt(txtTotalDeuterium.Text) * CInt(txtProductionPeriodTotal.Text) \ dividor)
+                txtTotalMetall.Text = CStr(CInt(txtTotalMetall.Text) * CDbl(txtProductionPeriodTotal.Text) \ dividor)
+                txtTotalCrystal.Text = CStr(CInt(txtTotalCrystal.Text) * CDbl(txtProductionPeriodTotal.Text) \ dividor)
+                txtTotalDeuterium.Text = CStr(CInt(txtTotalDeuterium.Text) * CDbl(txtProductionPeriodTotal.Text) \ dividor)
                 lblSumTotalProduction.Text = CStr(CInt(txtTotalMetall.Text) + CInt(txtTotalCrystal.Text) + CInt(txtTotalDeuterium.Text))
                 lblTotalEnergy.ResetText()
             Catch
+                lblSumTotalProduction.ResetText()
+                MsgBox("Metall, Crystal and Deuterium need whole numbers.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Total max production")
             End Try
 
         Else 'use planets values
@@ -633,8 +635,12 @@ Partial Public Class frmMain
 
         strResearches = CType(ReadFromFile(10), String)
         BeginLoop = InStr(strResearches, "$$$RESEARCHES$$$")
-        ' The +2 skips the CR and LF. If the marker is absent, InStr returns 0, and passing 0 as a
-        ' start position raises an error, so a research block must exist.
+        If BeginLoop = 0 Then
+            'no researches saved yet, so every level is 0
+            ReDim Researches(14)
+            Exit Sub
+        End If
+        ' The +2 skips the CR and LF.
         BeginLoop = InStr(BeginLoop, strResearches, vbCrLf) + 2
         For Count = 0 To 14
             ' Each field runs up to the next ";". All 15 fields must be terminated, or the length

@@ -155,7 +155,12 @@ Module modCalculations
 
         If TempBool And Not Input = "" Then
             'important for most of the following functions
-            Return CStr(CInt(Input))
+            Try
+                Return CStr(CInt(Input))
+            Catch
+                ' A lone sign or a number beyond the Integer range is rejected too.
+                Return CStr(0)
+            End Try
         Else
             Return CStr(0)
         End If

@@ -154,6 +154,11 @@ Public Class EmpireTests
         Assert.Equal("704", Form.txtTotalCrystal.Text)
         Assert.Equal("386", Form.txtTotalDeuterium.Text)
         Assert.Equal("2686", Form.lblSumTotalProduction.Text)
+        'a lone sign is no period
+        Form.txtProductionPeriodTotal.Text = "-"
+        Form.btnCalculateTotalMaxProduction.PerformClick()
+        Assert.Equal("1", Form.txtProductionPeriodTotal.Text)
+        Assert.Equal("798", Form.txtTotalMetall.Text)
 
         'recalculated from the building levels
         Form.btnRecalculatePlanetsProduction.Checked = True
@@ -196,8 +201,13 @@ Public Class EmpireTests
 
     <Fact>
     Public Sub SaveResearches_ReturnsToTheOverviewWithTheirWorth()
+        'an empire.OOG begun by a planet's save holds no researches yet
+        File.Delete(Path.Combine(Folder, "empire.OOG"))
         Start("TabEmpire")
+        Form.btnHomePlanet.PerformClick()
+        Form.btnSavePlanetInfo.PerformClick()
         Form.btnEmpireOverview.PerformClick()
+        Assert.Equal("0", Form.lblResearchesWorth.Text)
         Form.btnAddResearches.PerformClick()
         Assert.True(Form.panResearches.Visible)
         Assert.Equal("0", Form.txtEspionageTechnology.Text)
