@@ -594,10 +594,14 @@ Partial Public Class frmMain
 
         For I = 0 To 14
             Try
-                ' An empty or non-numeric box writes an empty field, which loads back as 0. CInt
-                ' rounds fractional entries.
+                ' An empty box writes an empty field, which loads back as 0; a non-numeric one stops
+                ' the save. CInt rounds fractional entries.
                 strLineOfText = strLineOfText & CStr(CInt(txtResearches(I).Text)) & ";"
             Catch
+                If txtResearches(I).Text <> "" Then
+                    MsgBox("""" & txtResearches(I).Text & """ is not a number. The researches were not saved.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "Save researches")
+                    Exit Sub
+                End If
                 strLineOfText = strLineOfText & ";"
             End Try
         Next
