@@ -1,8 +1,0 @@
-Option Explicit On 
-
-Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
-#Region " Windows Form Designer generated code "
-#End Region
-End Class
