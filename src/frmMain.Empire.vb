@@ -50,7 +50,6 @@ Partial Public Class frmMain
         End If
 
         Dim ProductionPeriod As Single
-        Dim IntProductionPeriod As Integer
 
         'retrieve the users inputted production period
         If txtProductionPeriodTotal.Text = "" Or CorrectInput(txtProductionPeriodTotal.Text, True) = 0 Then
@@ -92,9 +91,9 @@ Partial Public Class frmMain
                 Next
 
                 'divide by dividor and multiply with the period size to get totals for the whole productionperiod
-                TotalMetall = CLng((TotalMetall * ProductionPeriod)) \ dividor
-                TotalCrystal = CLng((TotalCrystal * ProductionPeriod)) \ dividor
-                TotalDeuterium = CLng((TotalDeuterium * ProductionPeriod)) \ dividor
+                TotalMetall = CLng(TotalMetall * ProductionPeriod) \ dividor
+                TotalCrystal = CLng(TotalCrystal * ProductionPeriod) \ dividor
+                TotalDeuterium = CLng(TotalDeuterium * ProductionPeriod) \ dividor
 
                 'write to textboxes
                 txtTotalMetall.Text = CStr(TotalMetall)
@@ -139,10 +138,10 @@ Partial Public Class frmMain
                 TotalProduction = TotalMetall + TotalCrystal + TotalDeuterium
 
                 'divide by dividor and multiply with the period size to get totals for the whole productionperiod
-                TotalMetall = CLng((ProductionPeriod * TotalMetall)) \ dividor
-                TotalCrystal = CLng((ProductionPeriod * TotalCrystal)) \ dividor
-                TotalDeuterium = CLng((ProductionPeriod * TotalDeuterium)) \ dividor
-                TotalProduction = CLng((ProductionPeriod * TotalProduction)) \ dividor
+                TotalMetall = CLng(ProductionPeriod * TotalMetall) \ dividor
+                TotalCrystal = CLng(ProductionPeriod * TotalCrystal) \ dividor
+                TotalDeuterium = CLng(ProductionPeriod * TotalDeuterium) \ dividor
+                TotalProduction = CLng(ProductionPeriod * TotalProduction) \ dividor
 
                 'write totals to textboxes
                 txtTotalMetall.Text = Format(TotalMetall, "#####")
@@ -151,7 +150,7 @@ Partial Public Class frmMain
                 lblSumTotalProduction.Text = Format(TotalProduction, "#####")
 
                 'total energy and warn if needed
-                lblTotalEnergy.Text = Format(CLng((TotalEnergy)) \ dividor, "#####")
+                lblTotalEnergy.Text = Format(CLng(TotalEnergy) \ dividor, "#####")
                 If EnergyShortages > 0 Then
                     lblEnergyShortages.Text = CStr(EnergyShortages)
                     lblEnergyShortages.ForeColor = Color.Firebrick
@@ -313,7 +312,7 @@ Partial Public Class frmMain
                 ReDim Preserve Planets(I).Buildings(17)
                 ' K is used as the table index in BuildingWorth, so this range must match its 0 to
                 ' 17 tables.
-                sngTotalBuildingsWorth = sngTotalBuildingsWorth + BuildingWorth(CSng(Planets(I).Buildings(K)), CSng(K), CSng(A), CSng(B), CSng(C))
+                sngTotalBuildingsWorth = sngTotalBuildingsWorth + BuildingWorth(Planets(I).Buildings(K), K, A, B, C)
                 'BuildingWorth() takes Singles while the levels and weights are Integers
             Next
         Next
@@ -329,80 +328,80 @@ Partial Public Class frmMain
         Dim BuildingBasePriceMetall(17) As Single
         Dim BuildingBasePriceCrystal(17) As Single
         Dim BuildingBasePriceDeuterium(17) As Single
-        Dim BasePriceFactor((17)) As Single
+        Dim BasePriceFactor(17) As Single
 
         BuildingBasePriceMetall(0) = 60
         BuildingBasePriceCrystal(0) = 15
         BuildingBasePriceDeuterium(0) = 0
-        BasePriceFactor((0)) = 1.5
+        BasePriceFactor(0) = 1.5
         BuildingBasePriceMetall(1) = 48
         BuildingBasePriceCrystal(1) = 24
         BuildingBasePriceDeuterium(1) = 0
-        BasePriceFactor((1)) = 1.6
+        BasePriceFactor(1) = 1.6
         BuildingBasePriceMetall(2) = 225
         BuildingBasePriceCrystal(2) = 75
         BuildingBasePriceDeuterium(2) = 0
-        BasePriceFactor((2)) = 1.5
+        BasePriceFactor(2) = 1.5
         BuildingBasePriceMetall(3) = 75
         BuildingBasePriceCrystal(3) = 30
         BuildingBasePriceDeuterium(3) = 0
-        BasePriceFactor((3)) = 1.5
+        BasePriceFactor(3) = 1.5
         BuildingBasePriceMetall(4) = 900
         BuildingBasePriceCrystal(4) = 360
         BuildingBasePriceDeuterium(4) = 180
-        BasePriceFactor((4)) = 1.8
+        BasePriceFactor(4) = 1.8
         BuildingBasePriceMetall(5) = 400
         BuildingBasePriceCrystal(5) = 120
         BuildingBasePriceDeuterium(5) = 200
-        BasePriceFactor((5)) = 2
+        BasePriceFactor(5) = 2
         BuildingBasePriceMetall(6) = 1000000
         BuildingBasePriceCrystal(6) = 500000
         BuildingBasePriceDeuterium(6) = 100000
-        BasePriceFactor((6)) = 2
+        BasePriceFactor(6) = 2
         BuildingBasePriceMetall(7) = 400
         BuildingBasePriceCrystal(7) = 200
         BuildingBasePriceDeuterium(7) = 100
-        BasePriceFactor((7)) = 2
+        BasePriceFactor(7) = 2
         BuildingBasePriceMetall(8) = 2000
         BuildingBasePriceCrystal(8) = 0
         BuildingBasePriceDeuterium(8) = 0
-        BasePriceFactor((8)) = 2
+        BasePriceFactor(8) = 2
         BuildingBasePriceMetall(9) = 2000
         BuildingBasePriceCrystal(9) = 1000
         BuildingBasePriceDeuterium(9) = 0
-        BasePriceFactor((9)) = 2
+        BasePriceFactor(9) = 2
         BuildingBasePriceMetall(10) = 2000
         BuildingBasePriceCrystal(10) = 2000
         BuildingBasePriceDeuterium(10) = 0
-        BasePriceFactor((10)) = 2
+        BasePriceFactor(10) = 2
         BuildingBasePriceMetall(11) = 200
         BuildingBasePriceCrystal(11) = 400
         BuildingBasePriceDeuterium(11) = 200
-        BasePriceFactor((11)) = 2
+        BasePriceFactor(11) = 2
         BuildingBasePriceMetall(12) = 0
         BuildingBasePriceCrystal(12) = 50000
         BuildingBasePriceDeuterium(12) = 100000
-        BasePriceFactor((12)) = 2
+        BasePriceFactor(12) = 2
         BuildingBasePriceMetall(13) = 20000
         BuildingBasePriceCrystal(13) = 40000
         BuildingBasePriceDeuterium(13) = 0
-        BasePriceFactor((13)) = 2
+        BasePriceFactor(13) = 2
         BuildingBasePriceMetall(14) = 20000
         BuildingBasePriceCrystal(14) = 20000
         BuildingBasePriceDeuterium(14) = 1000
-        BasePriceFactor((14)) = 2
+        BasePriceFactor(14) = 2
         BuildingBasePriceMetall(15) = 20000
         BuildingBasePriceCrystal(15) = 40000
         BuildingBasePriceDeuterium(15) = 20000
-        BasePriceFactor((15)) = 2
+        BasePriceFactor(15) = 2
         BuildingBasePriceMetall(16) = 20000
         BuildingBasePriceCrystal(16) = 40000
         BuildingBasePriceDeuterium(16) = 20000
-        BasePriceFactor((16)) = 2
+        BasePriceFactor(16) = 2
         BuildingBasePriceMetall(17) = 2000000
         BuildingBasePriceCrystal(17) = 4000000
         BuildingBasePriceDeuterium(17) = 2000000
-        BasePriceFactor((17)) = 2
+        BasePriceFactor(17) = 2
 
         ' Sum of a geometric series, base * (1 - f^L) / (1 - f), which equals base + base*f + ...
         ' + base*f^(L-1), the cost of every level from 1 to L. Example: index 0 at level 3 with
@@ -443,7 +442,7 @@ Partial Public Class frmMain
             ' Guarantees 15 entries even if loading produced fewer.
             ReDim Preserve Researches(14)
 
-            sngResearchesWorth = sngResearchesWorth + ResearchesWorth(CSng(Researches(I)), CSng(I), CSng(A), CSng(B), CSng(C))
+            sngResearchesWorth = sngResearchesWorth + ResearchesWorth(Researches(I), I, A, B, C)
         Next
 
         ' Thousands, with the same rounding as the buildings total.
@@ -458,68 +457,68 @@ Partial Public Class frmMain
         Dim BuildingBasePriceMetall(14) As Single
         Dim BuildingBasePriceCrystal(14) As Single
         Dim BuildingBasePriceDeuterium(14) As Single
-        Dim BasePriceFactor((14)) As Single
+        Dim BasePriceFactor(14) As Single
 
         BuildingBasePriceMetall(0) = 200
         BuildingBasePriceCrystal(0) = 1000
         BuildingBasePriceDeuterium(0) = 200
-        BasePriceFactor((0)) = 2
+        BasePriceFactor(0) = 2
         BuildingBasePriceMetall(1) = 0
         BuildingBasePriceCrystal(1) = 400
         BuildingBasePriceDeuterium(1) = 600
-        BasePriceFactor((1)) = 2
+        BasePriceFactor(1) = 2
         BuildingBasePriceMetall(2) = 800
         BuildingBasePriceCrystal(2) = 200
         BuildingBasePriceDeuterium(2) = 0
-        BasePriceFactor((2)) = 2
+        BasePriceFactor(2) = 2
         BuildingBasePriceMetall(3) = 200
         BuildingBasePriceCrystal(3) = 600
         BuildingBasePriceDeuterium(3) = 0
-        BasePriceFactor((3)) = 2
+        BasePriceFactor(3) = 2
         BuildingBasePriceMetall(4) = 1000
         BuildingBasePriceCrystal(4) = 0
         BuildingBasePriceDeuterium(4) = 0
-        BasePriceFactor((4)) = 2
+        BasePriceFactor(4) = 2
         BuildingBasePriceMetall(5) = 0
         BuildingBasePriceCrystal(5) = 800
         BuildingBasePriceDeuterium(5) = 400
-        BasePriceFactor((5)) = 2
+        BasePriceFactor(5) = 2
         BuildingBasePriceMetall(6) = 0
         BuildingBasePriceCrystal(6) = 4000
         BuildingBasePriceDeuterium(6) = 2000
-        BasePriceFactor((6)) = 2
+        BasePriceFactor(6) = 2
         BuildingBasePriceMetall(7) = 400
         BuildingBasePriceCrystal(7) = 0
         BuildingBasePriceDeuterium(7) = 600
-        BasePriceFactor((7)) = 2
+        BasePriceFactor(7) = 2
         BuildingBasePriceMetall(8) = 2000
         BuildingBasePriceCrystal(8) = 4000
         BuildingBasePriceDeuterium(8) = 600
-        BasePriceFactor((8)) = 2
+        BasePriceFactor(8) = 2
         BuildingBasePriceMetall(9) = 10000
         BuildingBasePriceCrystal(9) = 20000
         BuildingBasePriceDeuterium(9) = 6000
-        BasePriceFactor((9)) = 2
+        BasePriceFactor(9) = 2
         BuildingBasePriceMetall(10) = 200
         BuildingBasePriceCrystal(10) = 100
         BuildingBasePriceDeuterium(10) = 0
-        BasePriceFactor((10)) = 2
+        BasePriceFactor(10) = 2
         BuildingBasePriceMetall(11) = 1000
         BuildingBasePriceCrystal(11) = 300
         BuildingBasePriceDeuterium(11) = 100
-        BasePriceFactor((11)) = 2
+        BasePriceFactor(11) = 2
         BuildingBasePriceMetall(12) = 2000
         BuildingBasePriceCrystal(12) = 4000
         BuildingBasePriceDeuterium(12) = 1000
-        BasePriceFactor((12)) = 2
+        BasePriceFactor(12) = 2
         BuildingBasePriceMetall(13) = 240000
         BuildingBasePriceCrystal(13) = 400000
         BuildingBasePriceDeuterium(13) = 160000
-        BasePriceFactor((13)) = 2
+        BasePriceFactor(13) = 2
         BuildingBasePriceMetall(14) = 0
         BuildingBasePriceCrystal(14) = 0
         BuildingBasePriceDeuterium(14) = 0
-        BasePriceFactor((14)) = 3
+        BasePriceFactor(14) = 3
 
         ' Same series as BuildingWorth. Index 14 has all base prices at zero, so it always adds 0
         ' whatever its level or factor.
@@ -590,7 +589,7 @@ Partial Public Class frmMain
         ' The new block is placed in front of the text ReadFromFile(10) returns.
         ' LoadResearchesFromFile uses the first marker it finds, so the newest save wins and older
         ' blocks are kept.
-        strOutputString = CStr(ReadFromFile(10))
+        strOutputString = ReadFromFile(10)
 
         For I = 0 To 14
             Try
@@ -631,13 +630,12 @@ Partial Public Class frmMain
     Private Sub LoadResearchesFromFile()
         'load researches info from empire file and into the array Researches
         Dim Count As Integer
-        Dim IntStart As Integer
         Dim IntLength As Integer
         Dim BeginLoop As Integer
         Dim strResearches As String
         Dim Dummy As String
 
-        strResearches = CType(ReadFromFile(10), String)
+        strResearches = ReadFromFile(10)
         BeginLoop = InStr(strResearches, "$$$RESEARCHES$$$")
         If BeginLoop = 0 Then
             'no researches saved yet, so every level is 0

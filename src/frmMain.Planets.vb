@@ -35,10 +35,10 @@ Partial Public Class frmMain
                 ' If all four worths are zero, the division gives NaN, CLng throws, and the Catch
                 ' leaves the percentage labels unchanged. Example: fleets 250 of a 1000 total
                 ' gives 25 and "25%". CLng rounds to the nearest whole number.
-                lblFleetsWorthInPercent.Text = CStr(CLng(sngTotalFleetsWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100) \ 1) & "%"
-                lblDefensesWorthInPercent.Text = CStr(CLng(sngTotalDefensesWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100) \ 1) & "%"
-                lblBuildingsWorthInPercent.Text = CStr(CLng(sngTotalBuildingsWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100) \ 1) & "%"
-                lblResearchesWorthInPercent.Text = CStr(CLng(sngResearchesWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100) \ 1) & "%"
+                lblFleetsWorthInPercent.Text = CStr(CLng(sngTotalFleetsWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100)) & "%"
+                lblDefensesWorthInPercent.Text = CStr(CLng(sngTotalDefensesWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100)) & "%"
+                lblBuildingsWorthInPercent.Text = CStr(CLng(sngTotalBuildingsWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100)) & "%"
+                lblResearchesWorthInPercent.Text = CStr(CLng(sngResearchesWorth / (sngTotalBuildingsWorth + sngTotalFleetsWorth + sngTotalDefensesWorth + sngResearchesWorth) * 100)) & "%"
             Catch
             End Try
 
@@ -316,7 +316,6 @@ Partial Public Class frmMain
 #Region "Planets"
     Private Sub btnCaclulatePlanetProduction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCaclulatePlanetProduction.Click
         Dim x As Integer
-        Dim MetallProductions As Single
         Dim EnergyProductions As Single
         Dim ProductionPeriod As Single
         Dim EnergyConsumptions As Single
@@ -335,15 +334,13 @@ Partial Public Class frmMain
             tmpDeuteriumSynth = txtDeuteriumSynthesizer.Text
             tmpFusionReactor = txtFusionReactor.Text
             tmpMaxTemperature = txtPlanetMaxTemp.Text
-            tmpFusionReactor = txtFusionReactor.Text
-            tmpMaxTemperature = txtPlanetMaxTemp.Text
             Dim tmpSolarSatellites As String
             Dim tmpSolarPlant As String
             tmpSolarSatellites = txtSolarSatellites.Text
             tmpSolarPlant = txtSolarPlant.Text
 
             ' An empty or zero period is replaced by 1, giving production for one period unit.
-            If txtProductionPeriod.Text = "" Or CDbl(CorrectInput(txtProductionPeriod.Text, True)) = 0 Then txtProductionPeriod.Text = CStr(1)
+            If txtProductionPeriod.Text = "" Or CDbl(CorrectInput(txtProductionPeriod.Text, True)) = 0 Then txtProductionPeriod.Text = "1"
 
             ProductionPeriod = CSng(txtProductionPeriod.Text)
 

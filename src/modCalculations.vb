@@ -33,7 +33,7 @@ Module modCalculations
             'shouldn't do anything if synthesizerlevel is 0 (shouldn't do something having no synthesizer built)
             If ToCalculatePlanetMaxTemp = 0 Then
                 'planetmaxtemp is required to calculate deuteriumproduction and has to be absolutely accurate
-                Call MsgBox("Max temp of planet is needed to calculate deuterium production!" & Chr(13) & Chr(10) & _
+                Call MsgBox("Max temp of planet is needed to calculate deuterium production!" & vbCrLf & _
                                     "If you gave a max temp of 0, then you have to change it to 1 or -1.")
             Else
                 ' Reached only for a nonzero max temp; for 0 the message is shown and the result
@@ -61,7 +61,7 @@ Module modCalculations
             'shouldn't do anything if no solarsatellite is built
             If TempPlanetMaxTemp = 0 Then
                 'planetmaxtemp is required to calculate deuteriumproduction of solarsatellites
-                Call MsgBox("Max temp of planet needed to calculate deuterium production!" & Chr(13) & Chr(10) & _
+                Call MsgBox("Max temp of planet needed to calculate deuterium production!" & vbCrLf & _
                             "If you gave a max temp of 0, then you have to change it to 1 or -1.")
             Else
                 ' \ truncates toward zero: max temp 40 gives 30 per satellite, -10 gives 18, and
@@ -159,10 +159,10 @@ Module modCalculations
                 Return CStr(CInt(Input))
             Catch
                 ' A lone sign or a number beyond the Integer range is rejected too.
-                Return CStr(0)
+                Return "0"
             End Try
         Else
-            Return CStr(0)
+            Return "0"
         End If
     End Function
     ''' <summary>
