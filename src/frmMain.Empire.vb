@@ -27,8 +27,8 @@ Partial Public Class frmMain
         Dim TotalEnergy As Single
         Dim TotalProduction As Single
 
-        Dim intMinesConsumption As Single
-        Dim intSolarPlantProduction As Single
+        Dim MinesConsumption As Single
+        Dim EnergyProduction As Single
         Dim intPlanet As Integer
 
         ' One of the three radio buttons must be checked. Otherwise this stays 0 and every "\
@@ -115,21 +115,21 @@ Partial Public Class frmMain
                     TotalDeuterium = TotalDeuterium + DeuteriumProduction(CStr(Planets(intPlanet).Buildings(2)), CStr(Planets(intPlanet).Buildings(4)), CStr(Planets(intPlanet).Production(0)))
 
                     'energy production
-                    intSolarPlantProduction = SolarSatellitesProduction(CStr(Planets(intPlanet).Fleet(8)), CStr(Planets(intPlanet).Production(0)))
-                    intSolarPlantProduction = intSolarPlantProduction + SolarPlantProduction(CStr(Planets(intPlanet).Buildings(3)))
-                    intSolarPlantProduction = intSolarPlantProduction + FusionReactorProduction(CStr(Planets(intPlanet).Buildings(4)))
-                    TotalEnergy = TotalEnergy + intSolarPlantProduction
+                    EnergyProduction = SolarSatellitesProduction(CStr(Planets(intPlanet).Fleet(8)), CStr(Planets(intPlanet).Production(0)))
+                    EnergyProduction = EnergyProduction + SolarPlantProduction(CStr(Planets(intPlanet).Buildings(3)))
+                    EnergyProduction = EnergyProduction + FusionReactorProduction(CStr(Planets(intPlanet).Buildings(4)))
+                    TotalEnergy = TotalEnergy + EnergyProduction
 
 
                     'energy consumption
-                    intMinesConsumption = MetallMineConsumption(CStr(Planets(intPlanet).Buildings(0)))
-                    intMinesConsumption = intMinesConsumption + CrystalMineConsumption(CStr(Planets(intPlanet).Buildings(1)))
-                    intMinesConsumption = intMinesConsumption + DeuteriumSynthesizerConsumption(CStr(Planets(intPlanet).Buildings(2)))
+                    MinesConsumption = MetallMineConsumption(CStr(Planets(intPlanet).Buildings(0)))
+                    MinesConsumption = MinesConsumption + CrystalMineConsumption(CStr(Planets(intPlanet).Buildings(1)))
+                    MinesConsumption = MinesConsumption + DeuteriumSynthesizerConsumption(CStr(Planets(intPlanet).Buildings(2)))
 
                     'check if there are energyshortages. could also use CalculateEnergyShortages()
                     'but this function doesnt check which of the buildings that are needing power
                     'and where it would be best to disable due to a shortage
-                    If intSolarPlantProduction - intMinesConsumption < 0 Then
+                    If EnergyProduction - MinesConsumption < 0 Then
                         EnergyShortages = EnergyShortages + 1
                     End If
                 Next
@@ -537,7 +537,7 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub btnInfoUsePlanetInfo_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfoUsePlanetInfo.Click
+    Private Sub btnInfoUsePlanetInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfoUsePlanetInfo.Click
         Dim strHelp As String
         strHelp = "When ""Use planet info"" is checked the program " & _
         "will use information that was previously stored about the " & _
@@ -633,7 +633,7 @@ Partial Public Class frmMain
         Dim IntLength As Integer
         Dim BeginLoop As Integer
         Dim strResearches As String
-        Dim Dummy As String
+        Dim ResearchToLoad As String
 
         strResearches = ReadFromFile(10)
         BeginLoop = InStr(strResearches, "$$$RESEARCHES$$$")
@@ -649,10 +649,10 @@ Partial Public Class frmMain
             ' goes negative and Mid fails.
             IntLength = InStr(BeginLoop, strResearches, ";") - BeginLoop
             ReDim Preserve Researches(Count)
-            Dummy = Mid(strResearches, BeginLoop, IntLength)
+            ResearchToLoad = Mid(strResearches, BeginLoop, IntLength)
             ' Empty fields count as level 0.
-            If Dummy = "" Then Dummy = "0"
-            Researches(Count) = CInt(Dummy)
+            If ResearchToLoad = "" Then ResearchToLoad = "0"
+            Researches(Count) = CInt(ResearchToLoad)
             BeginLoop = InStr(BeginLoop, strResearches, ";") + 1
         Next Count
     End Sub

@@ -289,7 +289,7 @@ Partial Public Class frmMain
         txtSearchPlanetInfo.ResetText()
         Call ClearEmpireInfo()
     End Sub
-    Private Sub btnExit3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit3.Click, btnExit.Click, btnExit2.Click, mnuFileExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit3.Click, btnExit.Click, btnExit2.Click, mnuFileExit.Click
         Me.Close()
     End Sub
 

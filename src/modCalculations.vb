@@ -51,22 +51,22 @@ Module modCalculations
 
     Public Function SolarSatellitesProduction(ByVal SolarSatellites As String, ByVal PlanetMaxTemp As String) As Single
         'calculate production of solarsatellites at planetmaxtemp
-        Dim ToCalculateSolarSatellites, TempPlanetMaxTemp As Integer
+        Dim ToCalculateSolarSatellites, ToCalculatePlanetMaxTemp As Integer
         Dim TempProduction As Single
 
         ToCalculateSolarSatellites = CorrectInput(SolarSatellites, False)
-        TempPlanetMaxTemp = CorrectInput(PlanetMaxTemp, False)
+        ToCalculatePlanetMaxTemp = CorrectInput(PlanetMaxTemp, False)
 
         If ToCalculateSolarSatellites > 0 Then
             'shouldn't do anything if no solarsatellite is built
-            If TempPlanetMaxTemp = 0 Then
+            If ToCalculatePlanetMaxTemp = 0 Then
                 'planetmaxtemp is required to calculate deuteriumproduction of solarsatellites
                 Call MsgBox("Max temp of planet needed to calculate deuterium production!" & vbCrLf & _
                             "If you gave a max temp of 0, then you have to change it to 1 or -1.")
             Else
                 ' \ truncates toward zero: max temp 40 gives 30 per satellite, -10 gives 18, and
                 ' 120 or more reaches the cap of 50.
-                TempProduction = TempPlanetMaxTemp \ 4 + 20
+                TempProduction = ToCalculatePlanetMaxTemp \ 4 + 20
                 'production per satellite is capped at 50
                 If TempProduction > 50 Then
                     TempProduction = 50
@@ -123,37 +123,37 @@ Module modCalculations
     ''' every level or temperature then counts as 0.
     ''' </summary>
     Public Function CorrectInput(ByVal Input As String, ByVal AcceptDecimal As Boolean) As String
-        Dim TempBool As Boolean
-        Dim TempInteger As Integer
-        Dim TempChar As Char
+        Dim InputIsValid As Boolean
+        Dim Position As Integer
+        Dim Character As Char
 
-        TempBool = True
+        InputIsValid = True
 
-        For TempInteger = 1 To Input.Length
-            TempChar = CChar(Mid(Input, TempInteger, 1))
-            Select Case TempChar
+        For Position = 1 To Input.Length
+            Character = CChar(Mid(Input, Position, 1))
+            Select Case Character
                 Case "0"c To "9"c
                     'do nothing - all's ok
                 Case "+"c, "-"c
                     ' A sign is allowed only as the first character, so "+5" gives 5 and "5-"
                     ' gives 0.
-                    If Not TempInteger = 1 Then
-                        TempBool = False
+                    If Not Position = 1 Then
+                        InputIsValid = False
                         Exit For
                     End If
                 Case ","c
                     'decimal
                     If Not AcceptDecimal Then
-                        TempBool = False
+                        InputIsValid = False
                         Exit For
                     End If
                 Case Else
-                    TempBool = False
+                    InputIsValid = False
                     Exit For
             End Select
         Next
 
-        If TempBool And Not Input = "" Then
+        If InputIsValid And Not Input = "" Then
             'important for most of the following functions
             Try
                 Return CStr(CInt(Input))
@@ -170,12 +170,12 @@ Module modCalculations
     ''' CorrectInput accepts ",".
     ''' </summary>
     Public Function InValidInput(ByVal Input As String, ByVal AcceptDecimal As Boolean) As Boolean
-        Dim TempInteger As Integer
-        Dim TempChar As Char
+        Dim Position As Integer
+        Dim Character As Char
 
-        For TempInteger = 1 To Input.Length
-            TempChar = CChar(Mid(Input, TempInteger, 1))
-            Select Case TempChar
+        For Position = 1 To Input.Length
+            Character = CChar(Mid(Input, Position, 1))
+            Select Case Character
                 Case "0"c To "9"c
                     'do nothing - all's ok
                 Case "."c
